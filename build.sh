@@ -9,7 +9,7 @@ if [ -z "${DISPLAY:-}" ] && [ -z "${BUILD_SH_IN_XVFB:-}" ]; then
 fi
 export MONO_IOMAP=all
 dotnet build All.slnx -c Release -nologo -v q
-runner="$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 results=$(mktemp -d)
 status=0
 for dll in */tests/bin/Release/net48/*.Tests.dll; do
