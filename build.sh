@@ -8,7 +8,9 @@ if [ -z "${DISPLAY:-}" ] && [ -z "${BUILD_SH_IN_XVFB:-}" ]; then
   exec xvfb-run -a -s "-screen 0 1280x1024x24" bash "$0" "$@"
 fi
 export MONO_IOMAP=all
-dotnet build All.slnx -c Release -nologo -v q
+dotnet build All.slnx -c Release -nologo -v q -nodeReuse:false
+# No build server may end while the tests run: 004's keyboard names every running process.
+dotnet build-server shutdown >/dev/null
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 results=$(mktemp -d)
 status=0

@@ -530,7 +530,7 @@ Public Class frmMain
         Me.Controls.Add(B)
     End Sub
 
-    Private Sub RemoveAllButtons(ByVal Controls As Form.ControlCollection)
+    Private Sub RemoveAllButtons(ByVal Controls As Control.ControlCollection)
         ' Remove all
         Dim CTrl As Object
         Dim CTrlName As String

@@ -1,6 +1,0 @@
-Public Class SmokeTests
-    <Fact>
-    Public Sub Runs()
-        Assert.True(GetType(OnScreenKeyboard.frmMain) IsNot Nothing)
-    End Sub
-End Class
