@@ -73,5 +73,44 @@ Namespace My
                 Return CType(Me("XXHighEnd_com_amazon_webservices_AWSECommerceService"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("LightGray")>  _
+        Public Property FormBackColor() As Global.System.Drawing.Color
+            Get
+                Return CType(Me("FormBackColor"),Global.System.Drawing.Color)
+            End Get
+            Set
+                Me("FormBackColor") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property InitialXXADirectory() As String
+            Get
+                Return CType(Me("InitialXXADirectory"),String)
+            End Get
+            Set
+                Me("InitialXXADirectory") = value
+            End Set
+        End Property
     End Class
+End Namespace
+
+Namespace My
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.XXHighEnd.My.MySettings
+            Get
+                Return Global.XXHighEnd.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
