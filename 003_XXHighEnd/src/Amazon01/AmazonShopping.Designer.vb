@@ -7,6 +7,7 @@ Imports System.Diagnostics
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports XXHighEnd.Amazon02
 
 Namespace Amazon01
 '''<remarks/>

@@ -2,6 +2,10 @@ Imports System.ComponentModel
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports XXHighEnd.Amazon02
+Imports ArgumentsArgument = XXHighEnd.Amazon90.ArgumentsArgument
+Imports SimilarityLookupRequestSimilarityType = XXHighEnd.Amazon90.SimilarityLookupRequestSimilarityType
+Imports XXHighEnd.AmazonECS2009
 
 Namespace Amazon01
     

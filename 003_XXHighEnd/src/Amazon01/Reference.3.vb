@@ -2,6 +2,9 @@ Imports System.ComponentModel
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports XXHighEnd.Amazon02
+Imports BrowseNodeLookupRequest = XXHighEnd.Amazon90.BrowseNodeLookupRequest
+Imports CartClearRequest = XXHighEnd.Amazon90.CartClearRequest
 
 Namespace Amazon01
     

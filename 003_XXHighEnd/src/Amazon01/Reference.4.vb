@@ -4,6 +4,8 @@ Imports System.Diagnostics
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports XXHighEnd.Amazon02
+Imports SellerLocation = XXHighEnd.Amazon90.SellerLocation
 
 Namespace Amazon01
     

@@ -7,6 +7,9 @@ Imports System.Diagnostics
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports XXHighEnd.Amazon02
+Imports Bin = XXHighEnd.Amazon90.Bin
+Imports ListListType = XXHighEnd.AmazonECS2009.ListListType
 
 Namespace Amazon01
     

@@ -4,6 +4,8 @@ Option Explicit On
 Imports System
 Imports System.Xml.Serialization
 Imports System.Diagnostics
+Imports Tags = XXHighEnd.Amazon02.Tags
+Imports XXHighEnd.Amazon90
 
 Namespace Amazon01
     

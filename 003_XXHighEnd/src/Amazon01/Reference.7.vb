@@ -1,5 +1,6 @@
 Option Strict On
 Option Explicit On
+Imports XXHighEnd.Amazon90
 
 
 Namespace Amazon01

@@ -2,6 +2,10 @@ Imports System.ComponentModel
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports XXHighEnd.Amazon02
+Imports CartAddRequestItem = XXHighEnd.Amazon90.CartAddRequestItem
+Imports SellerListingSearchRequestOfferStatus = XXHighEnd.Amazon90.SellerListingSearchRequestOfferStatus
+Imports XXHighEnd.AmazonECS2009
 
 Namespace Amazon01
     

@@ -2,6 +2,7 @@ Imports Microsoft.VisualBasic
 Imports System
 Imports System.Xml.Serialization
 Imports XXHighEnd.Amazon02
+Imports Price = XXHighEnd.Amazon01.Price
 
 Namespace Amazon02
 ''' <summary>

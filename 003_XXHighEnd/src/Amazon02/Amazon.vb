@@ -2,6 +2,8 @@ Option Strict Off
 Option Explicit On
 
 Imports System.Web.Services
+Imports Price = XXHighEnd.Amazon01.Price
+Imports ListListType = XXHighEnd.AmazonECS2009.ListListType
 
 Namespace Amazon02
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1"),  _

@@ -4,6 +4,7 @@ Imports System.Diagnostics
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports XXHighEnd.AmazonECS2009
 
 Namespace Amazon02
     

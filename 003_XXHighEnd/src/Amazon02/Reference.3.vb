@@ -1,4 +1,6 @@
 Imports System.ServiceModel
+Imports Price = XXHighEnd.Amazon01.Price
+Imports XXHighEnd.AmazonECS2009
 
 Namespace Amazon02
 

@@ -5,6 +5,8 @@ Imports System.ComponentModel
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports Price = XXHighEnd.Amazon01.Price
+Imports SellerLocation = XXHighEnd.Amazon90.SellerLocation
 
 Namespace Amazon02
     

@@ -2,6 +2,7 @@ Imports System.ComponentModel
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports Price = XXHighEnd.Amazon01.Price
 
 Namespace Amazon02
     

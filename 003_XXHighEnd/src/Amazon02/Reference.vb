@@ -1,5 +1,7 @@
 Option Strict On
 Option Explicit On
+Imports Price = XXHighEnd.Amazon01.Price
+Imports XXHighEnd.AmazonECS2009
 
 
 Namespace Amazon02

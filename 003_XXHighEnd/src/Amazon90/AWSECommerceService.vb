@@ -7,6 +7,8 @@ Imports System.Diagnostics
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports Price = XXHighEnd.Amazon01.Price
+Imports XXHighEnd.Amazon02
 
 Namespace Amazon90
     

@@ -1,3 +1,6 @@
+Imports Price = XXHighEnd.Amazon01.Price
+Imports Tags = XXHighEnd.Amazon02.Tags
+
 Namespace Amazon90
     
     '''<summary>

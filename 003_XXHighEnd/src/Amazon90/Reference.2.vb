@@ -2,6 +2,9 @@ Imports System.ComponentModel
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports Price = XXHighEnd.Amazon01.Price
+Imports XXHighEnd.Amazon02
+Imports XXHighEnd.AmazonECS2009
 
 
 Namespace Amazon90

@@ -7,6 +7,8 @@ Imports System.Diagnostics
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports XXHighEnd.Amazon02
+Imports ListListType = XXHighEnd.AmazonECS2009.ListListType
 
 Namespace Amazon90
     

@@ -5,6 +5,7 @@ Imports System
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports XXHighEnd.Amazon02
 
 Namespace Amazon90
     

@@ -8,6 +8,7 @@ Imports System.ServiceModel
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports XXHighEnd.Amazon02
 
 Namespace AmazonECS2009
     

@@ -5,6 +5,7 @@ Imports System.ComponentModel
 Imports System.Diagnostics
 Imports System.ServiceModel
 Imports System.Xml.Serialization
+Imports XXHighEnd.Amazon02
 
 Namespace AmazonECS2009
     

@@ -1,5 +1,6 @@
 Option Strict Off
 Option Explicit On
+Imports XXHighEnd.Amazon02
 
 Namespace AmazonECS2009
     
