@@ -33,8 +33,9 @@ Public Class Graph
     Public File4 As Boolean = False
     Public ms As UInt32
     ''' <summary>
-    ''' Only the minute, second and millisecond parts of these times reach the sample calculation,
-    ''' so the hour and date of the scale do not change which samples are drawn.
+    ''' Only the minute, second and millisecond parts of the start time, and the span to the end
+    ''' time, reach the sample calculation, so the hour and date of the scale do not change which
+    ''' samples are drawn.
     ''' </summary>
     Private dtmStartTime, dtmEndTime As DateTime
     Public AmplAvg1 As Int32 = 0
@@ -102,7 +103,7 @@ Public Class Graph
             ' (50 samples per millisecond, offset 52).
             ms = CUInt(((dtmStartTime.Minute * 60000) + (dtmStartTime.Second * 1000) + dtmStartTime.Millisecond))
             StartSample = CUInt(52 + (ms * 100) / 2)
-            ms = CUInt(((dtmEndTime.Minute * 60000) + (dtmEndTime.Second * 1000) + dtmEndTime.Millisecond))
+            ms = CUInt(ms + (dtmEndTime - dtmStartTime).TotalMilliseconds)
             EndSample = CUInt(52 + (ms * 100) / 2)
             ' Example: a 0 to 300000 ms view spans 15000001 samples; on a 1000-pixel area Ratio =
             ' 15000 - 1 = 14999. The -1 makes the column count slightly exceed the width.
@@ -114,8 +115,8 @@ Public Class Graph
                 e.G.DrawLine(Pens.Gray, 0, 150, Gantt1.TimeItemArea.Width, 150)
                 AmplAvg1 = 0
                 DynAvg1 = 0
-                ' EndSample ends at the length of the shortest loaded array, so every loaded file
-                ' has data for the whole range.
+                ' EndSample is bounded by the shortest loaded array; the fill loop below may widen
+                ' it again, and a file's samples past its array's end are skipped when drawing.
                 If EndSample > AnalArrayInt1.Length Then EndSample = CUInt(AnalArrayInt1.Length)
             End If
             If File2 = True Then
@@ -145,25 +146,25 @@ Public Class Graph
             Dim AmpFactor As Int32 = 750
             'Here we draw the buffer to our offscreen image.
             For t As Int32 = CInt(StartSample) To CInt(EndSample)
-                If File1 = True Then
+                If File1 = True AndAlso t < AnalArrayInt1.Length Then
                     ' Amplitude is subtracted so that positive values plot above the baseline,
                     ' since screen y grows downward.
                     AmplAvg1 -= AnalArrayInt1(t)
-                    ' Each dynamics sample is divided by 133 * 256 = 34048 and rounded on every
-                    ' step. A sample of 34048 adds one pixel, and much smaller ones add nothing.
-                    DynAvg1 = CInt(DynAvg1 + DynArrayInt1(t) / yFactor / 256)
+                    ' Each dynamics sample is divided by 133 here and the column sum by 256 when
+                    ' drawn, so a column summing to 34048 gives one pixel.
+                    DynAvg1 += DynArrayInt1(t) \ yFactor
                 End If
-                If File2 = True Then
+                If File2 = True AndAlso t < AnalArrayInt2.Length Then
                     AmplAvg2 -= AnalArrayInt2(t)
-                    DynAvg2 = CInt(DynAvg2 + DynArrayInt2(t) / yFactor / 256)
+                    DynAvg2 += DynArrayInt2(t) \ yFactor
                 End If
-                If File3 = True Then
+                If File3 = True AndAlso t < AnalArrayInt3.Length Then
                     AmplAvg3 -= AnalArrayInt3(t)
-                    DynAvg3 = CInt(DynAvg3 + DynArrayInt3(t) / yFactor / 256)
+                    DynAvg3 += DynArrayInt3(t) \ yFactor
                 End If
-                If File4 = True Then
+                If File4 = True AndAlso t < AnalArrayInt4.Length Then
                     AmplAvg4 -= AnalArrayInt4(t)
-                    DynAvg4 = CInt(DynAvg4 + DynArrayInt4(t) / yFactor / 256)
+                    DynAvg4 += DynArrayInt4(t) \ yFactor
                 End If
                 If t Mod Ratio = 0 Then
                     DrawPos += 1
@@ -173,6 +174,10 @@ Public Class Graph
                     AmplAvg2 = CInt(AmplAvg2 / 10 / AmpFactor)
                     AmplAvg3 = CInt(AmplAvg3 / 10 / AmpFactor)
                     AmplAvg4 = CInt(AmplAvg4 / 10 / AmpFactor)
+                    DynAvg1 = CInt(DynAvg1 / 256)
+                    DynAvg2 = CInt(DynAvg2 / 256)
+                    DynAvg3 = CInt(DynAvg3 / 256)
+                    DynAvg4 = CInt(DynAvg4 / 256)
                     If File1 = True Then
                         If DynAvg1 > 0 Then
                             ' Positive dynamics bars go up from one pixel above the baseline and
@@ -231,27 +236,26 @@ Public Class Graph
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetXXAFile1.Click
         Dim x As Int32 = 1
         GetXXAFile(x)
-        ' Set after GetXXAFile returns. If the dialog is cancelled, the names left by the previous
-        ' load are shown.
-        ToolTips.SetToolTip(btnGetXXAFile1, CStr(Track01 & " - " & Track02))
+        ' Set after GetXXAFile returns. If the dialog is cancelled, the tooltip is left as it was.
+        If x <> 0 Then ToolTips.SetToolTip(btnGetXXAFile1, CStr(Track01 & " - " & Track02))
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetXXAFile2.Click
         Dim x As Int32 = 2
         GetXXAFile(x)
-        ToolTips.SetToolTip(btnGetXXAFile2, CStr(Track01 & " - " & Track02))
+        If x <> 0 Then ToolTips.SetToolTip(btnGetXXAFile2, CStr(Track01 & " - " & Track02))
     End Sub
 
     Private Sub btnGetXXAFile3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetXXAFile3.Click
         Dim x As Int32 = 3
         GetXXAFile(x)
-        ToolTips.SetToolTip(btnGetXXAFile3, CStr(Track01 & " - " & Track02))
+        If x <> 0 Then ToolTips.SetToolTip(btnGetXXAFile3, CStr(Track01 & " - " & Track02))
     End Sub
 
     Private Sub btnGetXXAFile4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetXXAFile4.Click
         Dim x As Int32 = 4
         GetXXAFile(x)
-        ToolTips.SetToolTip(btnGetXXAFile4, CStr(Track01 & " - " & Track02))
+        If x <> 0 Then ToolTips.SetToolTip(btnGetXXAFile4, CStr(Track01 & " - " & Track02))
     End Sub
 
     Private Sub GetXXAFile(ByRef FileNum As Int32)
@@ -287,7 +291,7 @@ Public Class Graph
                                                Val(AnalArray(Temp).Substring(19, 9)))
                             ' The padding lets a line of 31 to 36 characters still give a
                             ' 9-character slice instead of throwing.
-                            DynArrayInt1(Temp) = CInt(Val((AnalArray(Temp) & "000000").Substring(28, 9)))
+                            DynArrayInt1(Temp) = CInt(Val((AnalArray(Temp) & "      ").Substring(28, 9)))
                         Next
                     Catch ex As Exception
                         Dim myResult1 As MsgBoxResult = MsgBox("File 1 error: " & Err.Description)
@@ -301,7 +305,7 @@ Public Class Graph
                         For Temp = 257 To AnalArray.Count - 8
                             AnalArrayInt2(Temp) = CInt(Val(AnalArray(Temp).Substring(10, 9)) - _
                                                Val(AnalArray(Temp).Substring(19, 9)))
-                            DynArrayInt2(Temp) = CInt(Val((AnalArray(Temp) & "000000").Substring(28, 9)))
+                            DynArrayInt2(Temp) = CInt(Val((AnalArray(Temp) & "      ").Substring(28, 9)))
                         Next
                     Catch ex As Exception
                         Dim myResult1 As MsgBoxResult = MsgBox("File 2 error: " & Err.Description)
@@ -311,22 +315,29 @@ Public Class Graph
                     ReDim AnalArrayInt3(AnalArray.Count)
                     DynArrayInt3 = New Int32(1) {}
                     ReDim DynArrayInt3(AnalArray.Count)
-                    ' No Try here, so a parse error goes out of the click handler.
-                    For Temp = 257 To AnalArray.Count - 8
-                        AnalArrayInt3(Temp) = CInt(Val(AnalArray(Temp).Substring(10, 9)) - _
-                                           Val(AnalArray(Temp).Substring(19, 9)))
-                        DynArrayInt3(Temp) = CInt(Val((AnalArray(Temp) & "000000").Substring(28, 9)))
-                    Next
+                    Try
+                        For Temp = 257 To AnalArray.Count - 8
+                            AnalArrayInt3(Temp) = CInt(Val(AnalArray(Temp).Substring(10, 9)) - _
+                                               Val(AnalArray(Temp).Substring(19, 9)))
+                            DynArrayInt3(Temp) = CInt(Val((AnalArray(Temp) & "      ").Substring(28, 9)))
+                        Next
+                    Catch ex As Exception
+                        Dim myResult1 As MsgBoxResult = MsgBox("File 3 error: " & Err.Description)
+                    End Try
                 Case 4
                     AnalArrayInt4 = New Int32(1) {}
                     ReDim AnalArrayInt4(AnalArray.Count)
                     DynArrayInt4 = New Int32(1) {}
                     ReDim DynArrayInt4(AnalArray.Count)
-                    For Temp = 257 To AnalArray.Count - 8
-                        AnalArrayInt4(Temp) = CInt(Val(AnalArray(Temp).Substring(10, 9)) - _
-                                           Val(AnalArray(Temp).Substring(19, 9)))
-                        DynArrayInt4(Temp) = CInt(Val((AnalArray(Temp) & "000000").Substring(28, 9)))
-                    Next
+                    Try
+                        For Temp = 257 To AnalArray.Count - 8
+                            AnalArrayInt4(Temp) = CInt(Val(AnalArray(Temp).Substring(10, 9)) - _
+                                               Val(AnalArray(Temp).Substring(19, 9)))
+                            DynArrayInt4(Temp) = CInt(Val((AnalArray(Temp) & "      ").Substring(28, 9)))
+                        Next
+                    Catch ex As Exception
+                        Dim myResult1 As MsgBoxResult = MsgBox("File 4 error: " & Err.Description)
+                    End Try
             End Select
             Track01 = AnalArray(2)
             Track02 = AnalArray(3)
@@ -357,6 +368,8 @@ Public Class Graph
             End If
             ' Scrolls by one so the time area repaints with the new data.
             Gantt1.TimeItemArea.ScrollHorizontal(1)
+        Else
+            FileNum = 0
         End If
     End Sub
 

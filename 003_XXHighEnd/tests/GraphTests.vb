@@ -159,6 +159,13 @@ Public Class GraphTests
         File.WriteAllLines(p, lines)
         Click("btnGetXXAFile2", p)
         Assert.StartsWith("File 2 error: ", Assert.Single(Messages))
+        Click("btnGetXXAFile3", p)
+        Assert.StartsWith("File 3 error: ", Messages(1))
+        ' A line that ends after a short dynamics value keeps that value.
+        lines(260) = lines(259).Substring(0, 28) & "34048"
+        File.WriteAllLines(p, lines)
+        Click("btnGetXXAFile4", p)
+        Assert.Equal(34048, G.DynArrayInt4(260))
     End Sub
 
     <Fact>
@@ -183,6 +190,9 @@ Public Class GraphTests
         ' 20 ms on about a thousand pixels rounds to Ratio 0, which becomes 1.
         Paint("2009-04-28 12:00:00", "2009-04-28 12:00:00.02")
         Assert.Equal(1S, G.Ratio)
+        ' Across the hour the end still lies the window's span after the start.
+        Paint("2009-04-28 12:59:59", "2009-04-28 13:00:01")
+        Assert.Equal(G.StartSample + 100000UI, G.EndSample)
     End Sub
 
     <Fact>
@@ -192,5 +202,12 @@ Public Class GraphTests
         Paint("2009-04-28 12:00:00", "2009-04-28 12:00:01")
         ' Bounded to the shorter array, then widened by the fixed 10000 samples of the fill loop.
         Assert.Equal(CUInt(G.AnalArrayInt3.Length + 10000), G.EndSample)
+        ' A longer file's lane goes on past the shortest file's end, and dynamics of a quarter of
+        ' 34048 every fourth sample add up to a bar.
+        Click("btnGetXXAFile2", Xxa("loud.xxa", 3000, 4000, 8512))
+        Dim bmp As Bitmap = Paint("2009-04-28 12:00:00", "2009-04-28 12:00:01")
+        Dim r As Integer = G.Ratio
+        Assert.Equal(Color.Teal.ToArgb(), bmp.GetPixel(2800 \ r - 51 \ r, 300 + CInt(-r * 4000 / 7500)).ToArgb())
+        Assert.Equal(Color.DimGray.ToArgb(), bmp.GetPixel(1500 \ r - 51 \ r, 298).ToArgb())
     End Sub
 End Class
