@@ -286,7 +286,7 @@ Partial Public Module Maintenance
         dir.ScrollUpButtonTop = Holder134.GetTop(RegistryEntry154.GetScrollUp(dir))
         dir.ScrollDownButtonTop = Holder134.GetTop(ScrollDownButton.GetScrollDown(dir))
 
-        SingletonHolder386.SetTop(RegistryEntry032.GetScrollCtrlUp(dir), Holder384.ToInteger(SingletonHolder2813.DecimalAdd(CDec(PlainSeal.GetBottom(Sentinel409.GetPictureUpLargeHere(dir))), SingletonHolder2813.DecimalAdd(dir.CtrlFactor, CDec(Sentinels.Constants.GetInt(193900))))))
+        SingletonHolder386.SetTop(RegistryEntry032.GetScrollCtrlUp(dir), Holder384.ToInteger(SingletonHolder2813.DecimalAdd(CDec(PlainSeal.GetBottom(Sentinel409.GetPictureUpLargeHere(dir))), Holder385.DecimalMultiply(dir.CtrlFactor, CDec(Sentinels.Constants.GetInt(193900))))))
 
         SingletonHolder386.SetTop(RegistryEntry154.GetScrollUp(dir), Holder384.ToInteger(SingletonHolder2813.DecimalAdd(CDec(PlainSeal.GetBottom(RegistryEntry032.GetScrollCtrlUp(dir))), Holder385.DecimalMultiply(CDec(Sentinels.Constants.GetInt(193904)), dir.CtrlFactor))))
 
