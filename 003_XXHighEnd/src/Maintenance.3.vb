@@ -267,6 +267,7 @@ Public Module Maintenance
                         If Holder135.Compare(andFlag, StringTable.GetString(56102), Constants.GetInt(201240) <> 0) = Constants.GetInt(201244) Then
                             andFlag = StringTable.GetString(527646)
                             Holder037.WriteLog(Logfilename, Constants.GetInt(201248) <> 0, StringTable.GetString(740766), Constants.GetInt(201252) <> 0, Constants.GetInt(201256) <> 0)
+                            Holder268.Close(reader)
                             Exit For
                         End If
 
@@ -284,6 +285,7 @@ Public Module Maintenance
                         If Holder135.Compare(andFlag, StringTable.GetString(61423), Constants.GetInt(201284) <> 0) = Constants.GetInt(201288) Then
                             andFlag = StringTable.GetString(527646)
                             Holder037.WriteLog(Logfilename, Constants.GetInt(201292) <> 0, StringTable.GetString(740784), Constants.GetInt(201296) <> 0, Constants.GetInt(201300) <> 0)
+                            Holder268.Close(reader)
                             Exit For
                         End If
 
@@ -302,12 +304,13 @@ Public Module Maintenance
 
                         Holder037.WriteLog(Logfilename, Constants.GetInt(201332) <> 0, StringTable.GetString(740811), Constants.GetInt(201336) <> 0, Constants.GetInt(201340) <> 0)
 
-                        ' This branch flips andFlag the same way but does not leave the loop.
-                        ' A later album can therefore overwrite StringTable.GetString(527646)
+                        ' This branch flips andFlag the same way and also leaves the loop.
+                        ' A later album therefore cannot overwrite StringTable.GetString(527646)
                         ' with one of the other two values.
                         If Holder135.Compare(andFlag, StringTable.GetString(61423), Constants.GetInt(201344) <> 0) = Constants.GetInt(201348) Then
                             andFlag = StringTable.GetString(527646)
                             Holder037.WriteLog(Logfilename, Constants.GetInt(201352) <> 0, StringTable.GetString(740820), Constants.GetInt(201356) <> 0, Constants.GetInt(201360) <> 0)
+                            Exit For
                         Else
                             andFlag = StringTable.GetString(56102)
                             Holder037.WriteLog(Logfilename, Constants.GetInt(201364) <> 0, StringTable.GetString(740829), Constants.GetInt(201368) <> 0, Constants.GetInt(201372) <> 0)
