@@ -350,8 +350,6 @@ Partial Public Module Maintenance
 
                     LogicalLbound += 1
 
-                    RegKey2 = RegKey.OpenSubKey(Value)
-
                     Trace(Logfilename, False, "Info: Braces of Foreach Loop", False, False)
 
                     ' Guards against a negative depth left over from an earlier run, so the
@@ -365,6 +363,8 @@ Partial Public Module Maintenance
                     ' FLevel is raised before each recursive call and lowered again on every path
                     ' out of this iteration. It therefore equals the current nesting depth.
                     FLevel += 1
+
+                    RegKey2 = RegKey.OpenSubKey(Value, True)
 
                     Trace(Logfilename, False, StringTable.GetString(744078) & CStr(FLevel) & Value, False, False)
 
@@ -384,6 +384,8 @@ Partial Public Module Maintenance
 
                         Trace(Logfilename, False, StringTable.GetString(744137) & RegKey2.Name & StringTable.GetString(393318) & Err.Description, False, False)
 
+                        RegKey2.Close()
+
                         FLevel -= 1
 
                         Continue For
@@ -399,6 +401,8 @@ Partial Public Module Maintenance
                         Try
 
                             Trace(Logfilename, False, StringTable.GetString(744159), False, False)
+
+                            RegKey2.Close()
 
                             RegKey2 = RegKey.OpenSubKey(Value, True)
 
@@ -417,11 +421,13 @@ Partial Public Module Maintenance
 
                         Catch ex As Exception
 
-                            Trace(Logfilename, False, StringTable.GetString(744206) & RegKey2.Name & StringTable.GetString(523070) & Err.Description, False, False)
+                            Trace(Logfilename, False, StringTable.GetString(744206) & RegKey.Name & "\" & Value & StringTable.GetString(523070) & Err.Description, False, False)
 
                         End Try
 
                     End If
+
+                    If RegKey2 IsNot Nothing Then RegKey2.Close()
 
                     Trace(Logfilename, False, "Info: Next Backward-compatible feedback output on possible trimfunction results - DcPP problem-solution, here in XXHighEnd as well", False, False)
 
@@ -433,7 +439,7 @@ Partial Public Module Maintenance
 
                     FLevel -= 1
 
-                    Trace(Logfilename, False, StringTable.GetString(393919) & RegKey2.Name & StringTable.GetString(393318) & Err.Description, False, False)
+                    Trace(Logfilename, False, StringTable.GetString(393919) & RegKey.Name & "\" & Value & StringTable.GetString(393318) & Err.Description, False, False)
 
                 End Try
 
