@@ -58,7 +58,7 @@ Partial Public Module Maintenance
             If Not (DoNotOverwriteCoverart = False) AndAlso Not s.IndexOf(FileNameJPG) = -1 Then
                 Continue For  'dont overwrite existing coverart
             End If
-            file = s
+            If DoNotOverwriteCoverart = False Then file = s
 
 
             fname = file
@@ -223,7 +223,7 @@ Partial Public Module Maintenance
         art = ""
 
 
-        art = ntrim(GetDirName(xform, xform.LibraryList.Items.Item(xform.LastClickedLibraryItem).Text))
+        If xform.LastClickedLibraryItem <> -1 Then art = ntrim(GetDirName(xform, xform.LibraryList.Items.Item(xform.LastClickedLibraryItem).Text))
 
         If art.Equals(GetDirName(xform, GetStringFromInterface(xform, "FromTidal"))) Or art.Equals(GetDirName(xform, GetStringFromInterface(xform, "FromTidalUnchecked"))) Then
             EnableControl(xform, xform.ConvertToTidalTT, True)
@@ -301,7 +301,7 @@ Partial Public Module Maintenance
         img = Nothing
         xform.img2 = Nothing
 
-        If Not FileExists(xform) Then Exit Sub
+        If Not FileExists(xform) Then Common.ShowProcessingIcon(xform, False) : Exit Sub
 
         For Each id In selids
             path = FileMisc.GetLibFileNameByID(xform, id)
@@ -321,8 +321,8 @@ Partial Public Module Maintenance
 
 
             ' possible problem with cover selection as the Performers and Artists are mixed: artist is mixed into the basefilename
-            If path.IndexOf("FLAC") > -1 Then
-                ' The last four characters are cut wherever "FLAC" appears. For example,
+            If path.EndsWith("FLAC") Then
+                ' The last four characters are cut when the path ends in "FLAC". For example,
                 ' "D:\Music\Album FLAC" becomes "D:\Music\Album ".
                 path = Left(path, path.Length - 4)
             End If
@@ -340,6 +340,8 @@ Partial Public Module Maintenance
                 ' Answering No stops the whole remaining selection, not just this album.
                 If MessageBox.Show(String.Format("The Album: {0} already exists! Merge?", tidaldestination), "Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.No Then
                     MessageBox.Show("Operation aborted", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+                    Common.ShowProcessingIcon(xform, False)
+                    ScanFilesToolStripMenuItem_Click(xform, Nothing)
                     Exit Sub
                 End If
             End If
@@ -380,7 +382,7 @@ CopyWithWaiting:
                 ' If the source has a JPG, the matching file in the destination is deleted before
                 ' the folder is moved.
                 If Directory.GetFiles(path, String.Format("*{0}", FileNameJPG)).Length > 0 Then
-                    path_move = PathCombine(tidaldestination, String.Format("{0}{1}", Directory.GetFiles(path, String.Format("*{0}", FileNameJPG)).GetValue(0), FileNameJPG))
+                    path_move = PathCombine(tidaldestination, System.IO.Path.GetFileName(Directory.GetFiles(path, String.Format("*{0}", FileNameJPG))(0)))
                     DeleteFile(path_move)
                 End If
 
