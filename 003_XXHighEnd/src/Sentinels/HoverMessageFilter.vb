@@ -16,7 +16,7 @@ Namespace Global.Sentinels
 
         Private firstPoint, secondPoint As System.Drawing.Point
 
-        Public Declare Function WindowFromPoint Lib "user32.dll" (ByVal first As System.Drawing.Point, ByVal second As System.Drawing.Point) As IntPtr
+        Public Declare Function WindowFromPoint Lib "user32.dll" (ByVal first As System.Drawing.Point) As IntPtr
         Private Declare Function GetClassName Lib "user32" Alias "GetClassNameA" (ByVal hWnd As Long, ByVal className As String, ByVal maxCount As Long) As Long
         Public Declare Function SendMessage Lib "user32.dll" Alias "SendMessageA" (ByVal hWnd As IntPtr, ByVal msg As UInteger, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As IntPtr
         Private Const WM_MOUSEWHEEL As Integer = &H20A
@@ -25,10 +25,10 @@ Namespace Global.Sentinels
         Public Function PreFilterMessage(ByRef pm As System.Windows.Forms.Message) As Boolean Implements System.Windows.Forms.IMessageFilter.PreFilterMessage
             Dim msgId As Integer = Sentinel137.nzj(pm)
             If SingletonHolder372.shn(msgId, Constants.GetInt(192196)) Then
-                firstPoint = cursorPair.First
+                firstPoint = System.Windows.Forms.Cursor.Position
                 secondPoint = cursorPair.Second
 
-                Dim gp As IntPtr = WindowFromPoint(firstPoint, secondPoint)
+                Dim gp As IntPtr = WindowFromPoint(firstPoint)
 
                 Dim xy As System.Drawing.Point
                 dbi.qaz(xy, DryFlag.nfi(daz.qah(pm)))
