@@ -134,13 +134,13 @@ Partial Public NotInheritable Class Tidal
                         Exit Do
                     End If
                     ArtistEntry = Holder160.Substring(PagePart, Constants.GetInt(27252), EndIndex - Constants.GetInt(27256))
-                    ' Empty entries are not added to ArtistEntries, and PagePart is only
-                    ' advanced past entries that are added.
+                    ' Empty entries are not added to ArtistEntries, and PagePart is
+                    ' advanced past every entry.
                     If Holder135.Compare(ArtistEntry, "", Constants.GetInt(27260) <> 0) <> Constants.GetInt(27264) Then
                         Holder325.AddItem(ArtistEntries, ArtistEntry)
                         Sentinel060.Log(Me, LogFileName, Constants.GetInt(27268) <> 0, StringTable.GetString(397716) & ArtistEntry, Constants.GetInt(27272) <> 0, Constants.GetInt(27276) <> 0)
-                        PagePart = Holder171.Left(PagePart, EndIndex + Constants.GetInt(27280))
                     End If
+                    PagePart = Holder171.Left(PagePart, EndIndex + Constants.GetInt(27280))
                 Loop
 
                 Do
@@ -202,7 +202,9 @@ Partial Public NotInheritable Class Tidal
                             End If
                             Sentinel060.Log(Me, LogFileName, Constants.GetInt(27412) <> 0, StringTable.GetString(398447) & artistname, Constants.GetInt(27416) <> 0, Constants.GetInt(27420) <> 0)
                             ArtistNameFound = (Constants.GetInt(27424) And &HFF) <> 0
-                        ElseIf SingletonHolder0183.Contains(Holder166.ToLower(ArtistSearchName), Holder166.ToLower(artistname)) Then
+                        ElseIf Not SingletonHolder0183.Contains(Holder166.ToLower(artistname), Holder166.ToLower(ArtistSearchName)) Then
+                            Continue For
+                        Else
                             Sentinel060.Log(Me, LogFileName, Constants.GetInt(27428) <> 0, StringTable.GetString(398504) & artistname, Constants.GetInt(27432) <> 0, Constants.GetInt(27436) <> 0)
                         End If
                         ' The artist name is capped at a fixed length before cleaning, which
@@ -302,7 +304,7 @@ Partial Public NotInheritable Class Tidal
                                 NumberOfVolumes = Constants.GetInt(27756)
                                 AlbumInfo = ""
                                 ' A failure while reading one album's fields is logged, and
-                                ' processing continues with whatever values were already set.
+                                ' that album is skipped.
                                 ' AlbumFolder, NumberOfVolumes and AlbumInfo are reset just
                                 ' before, so they never carry over from the previous album.
                                 Try
@@ -404,6 +406,7 @@ Partial Public NotInheritable Class Tidal
                                     ExtraInfo4 = NullSlot.Ask(Me, StringTable.GetString(401380), StartIndex, EndIndex, Constants.GetInt(28076), Constants.GetInt(28080), "", Constants.GetInt(28084))
                                 Catch ex As Exception
                                     Sentinel060.Log(Me, LogFileName, Constants.GetInt(28088) <> 0, StringTable.GetString(401421), Constants.GetInt(28092) <> 0, Constants.GetInt(28096) <> 0)
+                                    Continue For
                                 End Try
 
                                 Sentinel060.Log(Me, LogFileName, Constants.GetInt(28100) <> 0, StringTable.GetString(401466), Constants.GetInt(28104) <> 0, Constants.GetInt(28108) <> 0)
@@ -440,7 +443,7 @@ Partial Public NotInheritable Class Tidal
                                         If Holder135.Compare(Quality, MQAQuality, Constants.GetInt(28184) <> 0) = Constants.GetInt(28188) Then
                                             MqaInfo = StringTable.GetString(3653)
                                             SampleName = RegistryEntry174.CreateRef(SingletonHolder0243.MeasureSize(AlbumId) + Constants.GetDouble(28192))
-                                            SamplePath = TargetPath & SampleName & StringTable.GetString(402346)
+                                            SamplePath = Path.Combine(Path.GetTempPath(), SampleName & StringTable.GetString(402346))
                                             If Not SingletonHolder3142.TryDownload(Me, SampleName, StringTable.GetString(402357), SamplePath, Constants.GetInt(28204) <> 0, Constants.GetInt(28208) <> 0, Constants.GetInt(28200), 0D, "", MqaInfo) Then
                                                 Dim DownloadAnswer As MsgBoxResult = SingletonHolder3762.ShowVbMessage(StringTable.GetString(402374) & SampleName & StringTable.GetString(393318) & Err.Description & StringTable.GetString(10655), CType(Constants.GetInt(28236), MsgBoxStyle), StringTable.GetString(402429))
                                                 MqaInfo = ""
@@ -455,7 +458,7 @@ Partial Public NotInheritable Class Tidal
                                             ' a fill character, so folders sort in volume order.
                                             ' For example, with a width of two, volume 3 becomes
                                             ' "03" and comes before "10".
-                                            VolumePath = TidalPath & AlbumFolder & StringTable.GetString(402663) & RegistryEntry414.Repeat(Holder164.Box(VolumeIndex), Constants.GetInt(28276), ChrW(Constants.GetInt(28280))) & StringTable.GetString(1411)
+                                            VolumePath = TidalPath & AlbumFolder
                                             TargetPath = QuietFlag.BuildPath(AppContext.ContextFactory.GetClient(), VolumePath, Constants.GetInt(28288) <> 0, "")
                                             ' CoverPath is the volume's album-level path without
                                             ' the volume suffix. TargetPath below adds that
