@@ -343,7 +343,7 @@ Partial Public NotInheritable Class Tidal
                                 ' The track queried for MQA info is the album id plus one as a
                                 ' number, so "12345" gives "12346". A non-numeric id gives "1".
                                 MQATrackID = (Val(AlbumID) + 1).ToString
-                                MQAInfoFile = NewFolderPath & MQATrackID & ".txt"
+                                MQAInfoFile = Path.Combine(Path.GetTempPath(), MQATrackID & ".txt")
                                 DownloadSize = 0
                                 If Not RetrieveTidalTrackInfo(Me, MQATrackID, "track", MQAInfoFile, False, False, DownloadSize, 0D, "", MQAInfo) Then
                                     Dim MsgReturnValue As MsgBoxResult = MsgBox("error in retrieve MQA info in searchtidal: " & MQATrackID & " (" & Err.Description & ")", MsgBoxStyle.Critical, "Error retrieving MQA info")
