@@ -709,6 +709,8 @@ Partial Public NotInheritable Class Tidal
 
             Catch ex As Exception
 
+                System.Diagnostics.Trace.TraceError(ex.ToString())
+
                 ' Any exception restarts the whole search from the login check, until Counter
                 ' passes the limit. Earlier entries are processed again on each retry. Folder and
                 ' tag file creation are guarded by existence checks, but the WriteRow and
