@@ -156,7 +156,7 @@ Partial Public NotInheritable Class Tidal
                             End If
                             Dim BackPosition As Integer
                             For BackPosition = TracklistTrackStart - Sentinels.Constants.GetInt(31928) To TracklistTrackStart - SearchWindow Step Sentinels.Constants.GetInt(31944)
-                                If Holder135.Compare(Holder160.Substring(AlbumIndex, Checking, Sentinels.Constants.GetInt(31932)), StringTable.GetString(61863), Sentinels.Constants.GetInt(31936) <> 0) = Sentinels.Constants.GetInt(31940) Then
+                                If Holder135.Compare(Holder160.Substring(AlbumIndex, BackPosition, Sentinels.Constants.GetInt(31932)), StringTable.GetString(61863), Sentinels.Constants.GetInt(31936) <> 0) = Sentinels.Constants.GetInt(31940) Then
                                     Exit For
                                 End If
                             Next
@@ -370,10 +370,9 @@ Partial Public NotInheritable Class Tidal
                                 If Holder168.GetLength(Holder357.Concat(StreamingFilesGallery, FileName)) > MaxLength Then
                                     GalleryOverflow = Holder168.GetLength(Holder357.Concat(StreamingFilesGallery, FileName)) - MaxLength
                                 End If
-                                ' The single Overflow used for shortening is whatever
-                                ' IntMinimum.Calculate returns for the folder and gallery
-                                ' overflows.
-                                Overflow = IntMinimum.Calculate(FolderOverflow, GalleryOverflow)
+                                ' The single Overflow used for shortening is the larger of
+                                ' the folder and gallery overflows.
+                                Overflow = Math.Max(FolderOverflow, GalleryOverflow)
                                 Sentinel060.Log(Me, LogFileName, Sentinels.Constants.GetInt(32696) <> 0, StringTable.GetString(415347), Sentinels.Constants.GetInt(32700) <> 0, Sentinels.Constants.GetInt(32704) <> 0)
                                 If Overflow > Sentinels.Constants.GetInt(32708) Then
                                     Sentinel060.Log(Me, LogFileName, Sentinels.Constants.GetInt(32712) <> 0, Holder223.Format(StringTable.GetString(415400), TargetFolder, StringTable.GetString(1411), FileName), Sentinels.Constants.GetInt(32716) <> 0, Sentinels.Constants.GetInt(32720) <> 0)
