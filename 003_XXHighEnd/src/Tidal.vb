@@ -104,7 +104,7 @@ Partial Public NotInheritable Class Tidal
     Public Function SearchTrack(ByVal TrackName As String) As String
         Dim Offset As Integer = 0
         Log(LogFileName, True, "* Searching Track by it's name '" & TrackName, True, True)
-        Dim TidalLink As String = "search" & "?" & "query" & "=" & TrackName & "&" & "types" & "=" & "ALBUMS" & "&" & "token" & "=" & Token & "&" & "countryCode" & "=" & CountryCode & "&" & "limit" & "=" & Offset
+        Dim TidalLink As String = "search" & "?" & "query" & "=" & Uri.EscapeDataString(TrackName) & "&" & "types" & "=" & "ALBUMS" & "&" & "token" & "=" & Token & "&" & "countryCode" & "=" & CountryCode & "&" & "limit" & "=" & Offset
         Dim wn As Net.WebClient = NewWebClient()
         ' The proxy is reset only while ProxyClear is False. After the first call, later searches
         ' skip SetWebClientProxy.
@@ -134,14 +134,18 @@ Partial Public NotInheritable Class Tidal
         Dim wn As Net.WebClient = NewWebClient()
         Dim Answer As String = ""
         Log(LogFileName, True, "* Start downloading Tidal Albums of Artist '" & ArtistID, True, True)
-        ' There is no Try here, so a failed download propagates to the caller and the WebClient is
-        ' not disposed.
+        ' A failed download propagates to the caller after the WebClient is disposed.
         SetWebClientProxy(wn, Nothing)
         ApplyWebClientSettings(wn, SettingsIni.TidalLoginUseragent)
         If ProxyClear = False Then
             ProxyClear = True
         End If
-        Answer = WebClientDownload(wn, TidalLink)
+        Try
+            Answer = WebClientDownload(wn, TidalLink)
+        Catch
+            DisposeWebClient(wn)
+            Throw
+        End Try
         Log(LogFileName, True, "* Downloading Tidal Albums of Artist '" & ArtistID, True, True)
         DisposeWebClient(wn)
         Log(LogFileName, True, "* Answer for Album search of Artist'" & ArtistID, True, True)
@@ -245,7 +249,12 @@ Partial Public NotInheritable Class Tidal
                     Me.ProxyClear = True
                 End If
                 Log(LogFileName, True, "* Start reading for Albums info search data for Album '" & st2, True, True)
-                str = WebClientDownload(Write, st2)
+                Try
+                    str = WebClientDownload(Write, st2)
+                Catch
+                    DisposeWebClient(Write)
+                    Throw
+                End Try
                 Log(LogFileName, True, "* Download of Albums info search data for Album ID '" & st2, True, True)
                 DisposeWebClient(Write)
                 Log(LogFileName, True, "* Getting Albums info Finished for Album ID '" & AlbumsIDString, True, True)
@@ -256,7 +265,7 @@ Partial Public NotInheritable Class Tidal
                 ' I3 > 2 ends the loop after the third failed attempt. Failures here are not
                 ' logged.
                 If I3 > 2 Then
-                    GetAlbums = False
+                    GetAlbums = ""
                     Exit Do
                 End If
             End Try
@@ -284,7 +293,12 @@ Partial Public NotInheritable Class Tidal
                     Me.ProxyClear = True
                 End If
                 Log(LogFileName, True, "* Start downloading for Albums infos search data for Album ID '" & st1, True, True)
-                str = WebClientDownload(Write, st1)
+                Try
+                    str = WebClientDownload(Write, st1)
+                Catch
+                    DisposeWebClient(Write)
+                    Throw
+                End Try
                 Log(LogFileName, True, "* End downloading Albums info for Album ID '" & st1, True, True)
                 DisposeWebClient(Write)
                 Log(LogFileName, True, "* Finished downloading Album id for '" & AlbumID, True, True)
