@@ -257,8 +257,8 @@ Public Class frmMain
                 KeyboardButton(20, 25, 144 + SpaceY, 338, "\/", "{Down}")
                 KeyboardButton(21, 25, 144 + SpaceY, 358, ">", "{Right}")
 
-                If AltUsed = True Then ButtonAlt.BackColor = System.Drawing.Color.BlueViolet
-                If CtrlUsed = True Then ButtonCtrl.BackColor = System.Drawing.Color.BlueViolet
+                If AltUsed = True And Special = "%" Then ButtonAlt.BackColor = System.Drawing.Color.BlueViolet
+                If CtrlUsed = True And Special = "^" Then ButtonCtrl.BackColor = System.Drawing.Color.BlueViolet
 
                 Me.Tag = "1"
 
@@ -598,7 +598,7 @@ Cont1:
             ' part is matched against the fixed name. With no match, Window becomes zero and
             ' Key_Click sends nothing.
             If "(xxhighend)".Contains(XXStr.ToString.ToLower) Then
-                Window = _Process.Handle
+                Window = _Process.MainWindowHandle
                 Exit Sub
             End If
         Next
@@ -726,10 +726,12 @@ SizeOK:
     Private Sub AltD_MouseDown(ByVal Sender As Button, ByVal e As System.EventArgs) Handles AltD.MouseDown
         TimeDown = DateTime.Now
         AltDOK = False
-        If MDTimer Is Nothing Then MDTimer = New System.Timers.Timer
+        If MDTimer Is Nothing Then
+            MDTimer = New System.Timers.Timer
+            AddHandler MDTimer.Elapsed, AddressOf MouseDownTimerMethod
+        End If
         MDTimer.Interval = 333
         MDButton = AltD
-        AddHandler MDTimer.Elapsed, AddressOf MouseDownTimerMethod
         MDTimer.AutoReset = False
         MDTimer.Start()
     End Sub
@@ -887,6 +889,7 @@ SizeOK:
                 End If
                 KeyActive = False
                 Key = "}"
+                Exit Sub
             End If
 
             'Modify next 3 keys for Alt 
@@ -922,6 +925,7 @@ SizeOK:
                     If Key = "H" Then Key = "]"
                     If Key = "S" Then
                         MsgBox("Not yet implemented")
+                        Special = ""
                         KeyActive = False
                         Exit Sub
                     End If
@@ -974,11 +978,11 @@ SizeOK:
                         XXHighEnd.Start()
                         Key = "*"
                     End If
-                    ' And binds tighter than Or here, so only "u" depends on VolUpDownFast; "d",
-                    ' "s", "e", "n", "p" and "l" pick the remote helper in either case, and every
-                    ' other key starts the main program.
-                    If (VolUpDownFast And Key = "u" Or Key = "d" Or Key = "s" Or Key = "e" Or Key = "n" Or Key = "p" Or Key = "l") _
-                        Or (Not VolUpDownFast And Key = "s" Or Key = "e" Or Key = "n" Or Key = "p" Or Key = "l") Then
+                    ' With VolUpDownFast, "u" and "d" also pick the remote helper; "s", "e", "n",
+                    ' "p" and "l" pick it in either case, and every other key starts the main
+                    ' program.
+                    If (VolUpDownFast And (Key = "u" Or Key = "d" Or Key = "s" Or Key = "e" Or Key = "n" Or Key = "p" Or Key = "l")) _
+                        Or (Not VolUpDownFast And (Key = "s" Or Key = "e" Or Key = "n" Or Key = "p" Or Key = "l")) Then
                         XXHighEnd.StartInfo.FileName = XXStartupDir & "\XXHERemote.exe"
                     Else
                         XXHighEnd.StartInfo.FileName = XXStartupDir & "\XXHighEnd.exe"
@@ -995,6 +999,7 @@ SizeOK:
                     Else
                         System.Threading.Thread.Sleep(500)
                     End If
+                    XXHighEnd.Dispose()
                     SetXXWindow()
                     TreatSpecial()
                     KeyActive = False
@@ -1038,6 +1043,7 @@ SizeOK:
         ' Remove cursor if not being used
         If IsNothing(KBTimer) Then
             KBTimer = New System.Timers.Timer()
+            KBTimer.SynchronizingObject = Me
             KBTimer.Interval = 4 * 1000
             AddHandler KBTimer.Elapsed, AddressOf PositionCursorNow
         End If
@@ -1050,7 +1056,7 @@ SizeOK:
     End Sub
 
     ''' <summary>
-    ''' Runs on a thread-pool thread when KBTimer elapses.
+    ''' Runs on the form's thread when KBTimer elapses.
     ''' </summary>
     Private Sub PositionCursorNow()
         KBTimer.Enabled = False
@@ -1074,6 +1080,8 @@ SizeOK:
         ElseIf Special = "^" Then
             Special = ""
             If Not IsNothing(ButtonCtrl) Then ButtonCtrl.BackColor = System.Drawing.Color.Black
+        ElseIf Special = "^%" Then
+            Special = ""
         End If
     End Sub
 
@@ -1139,6 +1147,13 @@ SizeOK:
         Dim RedColor As System.Drawing.Color = System.Drawing.Color.Red
         BlueLine = New System.Drawing.Pen(RedColor, 1)
         e.Graphics.DrawPath(BlueLine, Cross_Red)
+
+        GreenLine.Dispose()
+        WhiteLine.Dispose()
+        BlueLine.Dispose()
+        Cross_Green.Dispose()
+        Cross_White.Dispose()
+        Cross_Red.Dispose()
 
     End Sub
 

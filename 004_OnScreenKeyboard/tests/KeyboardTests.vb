@@ -51,6 +51,7 @@ Public Class KeyboardTests
         Assert.Equal(Color.Black, Key(f, "Ctrl").BackColor)
         Click(f, "Alt")
         Assert.Equal("", Field(f, "Special"))
+        Assert.Equal(Color.Black, Key(f, "Alt").BackColor)
         Dim caps As CheckBox = Field(f, "_CapsLock")
         caps.Checked = True
         Assert.Equal(Color.BlueViolet, caps.BackColor)
@@ -90,7 +91,7 @@ Public Class KeyboardTests
         Click(f, "Alt-D")
         Mouse(altD, True, 5, 5)
         Mouse(altD, False, 5, 5)
-        Assert.Equal({"XXHERemote d"}, Calls())
+        Assert.Equal({"XXHighEnd d"}, Calls())
         Mouse(altD, True, 5, 5)
         Threading.Thread.Sleep(600)
         Mouse(altD, False, 5, 5)
@@ -110,7 +111,7 @@ Public Class KeyboardTests
     End Sub
 
     <Fact>
-    Public Sub With_XXHighEnd_running_Alt_N_is_refused_and_a_plain_key_goes_to_user32()
+    Public Sub With_XXHighEnd_running_Alt_N_is_refused_and_a_plain_key_needs_its_main_window()
         Dim player As Process = Running("XXHighEnd")
         Dim f As frmMain = Start(3, New Point(10, 600))
         Click(f, "Alt-N")
@@ -119,8 +120,8 @@ Public Class KeyboardTests
         player.Kill()
         player.WaitForExit()
         Assert.Empty(Calls())
-        Assert.Equal("Command not accepted because XXHighEnd is active", Messages(0))
-        Assert.StartsWith("SetForegroundWindow", Messages(1))
+        ' The player here has no window, so the key is not sent to user32.
+        Assert.Equal({"Command not accepted because XXHighEnd is active"}, Messages)
         f.Close()
     End Sub
 
@@ -137,6 +138,9 @@ Public Class KeyboardTests
         ' Ctl-Alt-X starts both without waiting for the first, so they may end in either order.
         Assert.Equal({"XXHERemote s", "XXHighEnd *"}, c.Skip(6).OrderBy(Function(x) x))
         Assert.Equal({"Not yet implemented"}, Messages)
+        ' The Ctrl-Alt prefix ends with its command: a plain key after it starts nothing.
+        Click(f, "»»", "Q")
+        Assert.Empty(Calls())
         f.Close()
     End Sub
 
