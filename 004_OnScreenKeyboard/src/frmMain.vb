@@ -1112,18 +1112,18 @@ SizeOK:
     ''' <summary>
     ''' All marks are drawn from sender.Width, so they stay in the top-right corner after scaling.
     ''' </summary>
-    Private Sub ButtonRightClick_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles AltD.Paint
+    Private Sub AltD_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles AltD.Paint
 
-        Dim Cross_Green As New System.Drawing.Drawing2D.GraphicsPath()
+        Dim Cross_Orange As New System.Drawing.Drawing2D.GraphicsPath()
 
         For i As Integer = 2 To 19
-            Cross_Green.AddLine(New System.Drawing.Point(sender.Width - 2, i), New System.Drawing.Point(sender.Width - i - 1, 1))
+            Cross_Orange.AddLine(New System.Drawing.Point(sender.Width - 2, i), New System.Drawing.Point(sender.Width - i - 1, 1))
         Next
 
-        Dim GreenLine As System.Drawing.Pen
-        Dim DarkRedColor As System.Drawing.Color = System.Drawing.Color.Orange
-        GreenLine = New System.Drawing.Pen(DarkRedColor, 1)
-        e.Graphics.DrawPath(GreenLine, Cross_Green)
+        Dim OrangeLine As System.Drawing.Pen
+        Dim OrangeColor As System.Drawing.Color = System.Drawing.Color.Orange
+        OrangeLine = New System.Drawing.Pen(OrangeColor, 1)
+        e.Graphics.DrawPath(OrangeLine, Cross_Orange)
 
 
         Dim Cross_White As New System.Drawing.Drawing2D.GraphicsPath()  ' Square's around "A" and "D"
@@ -1131,8 +1131,8 @@ SizeOK:
         Cross_White.AddClosedCurve(New System.Drawing.Point() {New Point(sender.width - 10, 1), New Point(sender.width - 8, 1), New Point(sender.width - 8, 7), New Point(sender.width - 13, 7), New Point(sender.width - 10, 1)}, 0.5)
 
         Dim WhiteLine As System.Drawing.Pen
-        Dim DarkRed As System.Drawing.Color = System.Drawing.Color.White
-        WhiteLine = New System.Drawing.Pen(DarkRed, 1)
+        Dim WhiteColor As System.Drawing.Color = System.Drawing.Color.White
+        WhiteLine = New System.Drawing.Pen(WhiteColor, 1)
         e.Graphics.DrawPath(WhiteLine, Cross_White)
 
 
@@ -1143,15 +1143,15 @@ SizeOK:
         Cross_Red.AddLine(New Point(sender.Width - 5, 4), New Point(sender.Width - 4, 7))
 
 
-        Dim BlueLine As System.Drawing.Pen
+        Dim RedLine As System.Drawing.Pen
         Dim RedColor As System.Drawing.Color = System.Drawing.Color.Red
-        BlueLine = New System.Drawing.Pen(RedColor, 1)
-        e.Graphics.DrawPath(BlueLine, Cross_Red)
+        RedLine = New System.Drawing.Pen(RedColor, 1)
+        e.Graphics.DrawPath(RedLine, Cross_Red)
 
-        GreenLine.Dispose()
+        OrangeLine.Dispose()
         WhiteLine.Dispose()
-        BlueLine.Dispose()
-        Cross_Green.Dispose()
+        RedLine.Dispose()
+        Cross_Orange.Dispose()
         Cross_White.Dispose()
         Cross_Red.Dispose()
 
