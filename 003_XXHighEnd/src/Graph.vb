@@ -233,14 +233,14 @@ Public Class Graph
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetXXAFile1.Click
+    Private Sub btnGetXXAFile1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetXXAFile1.Click
         Dim x As Int32 = 1
         GetXXAFile(x)
         ' Set after GetXXAFile returns. If the dialog is cancelled, the tooltip is left as it was.
         If x <> 0 Then ToolTips.SetToolTip(btnGetXXAFile1, CStr(Track01 & " - " & Track02))
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetXXAFile2.Click
+    Private Sub btnGetXXAFile2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetXXAFile2.Click
         Dim x As Int32 = 2
         GetXXAFile(x)
         If x <> 0 Then ToolTips.SetToolTip(btnGetXXAFile2, CStr(Track01 & " - " & Track02))
