@@ -10,18 +10,18 @@ Public NotInheritable Class Form1
 
         components = New System.ComponentModel.Container()
         contextMenu1 = New ContextMenu()
-        menuItem1 = New MenuItem()
-        menuItem2 = New MenuItem()
-        menuItem3 = New MenuItem()
+        menuItemConfig = New MenuItem()
+        menuItemStart = New MenuItem()
+        menuItemExit = New MenuItem()
 
-        Me.contextMenu1.MenuItems.AddRange(New MenuItem() {menuItem1, menuItem2, menuItem3})
+        Me.contextMenu1.MenuItems.AddRange(New MenuItem() {menuItemConfig, menuItemStart, menuItemExit})
 
-        menuItem1.Index = 0
-        menuItem1.Text = "Config"
-        menuItem2.Index = 1
-        menuItem2.Text = "Start"
-        menuItem3.Index = 2
-        menuItem3.Text = "Exit"
+        menuItemConfig.Index = 0
+        menuItemConfig.Text = "Config"
+        menuItemStart.Index = 1
+        menuItemStart.Text = "Start"
+        menuItemExit.Index = 2
+        menuItemExit.Text = "Exit"
 
         Me.Text = "JALTEVIO TCP Listener for WiFi Remotes"
 
@@ -51,9 +51,9 @@ Public NotInheritable Class Form1
     Public ConfigFile As String = ""
 
     Private contextMenu1 As System.Windows.Forms.ContextMenu
-    Friend WithEvents menuItem1 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem2 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem3 As System.Windows.Forms.MenuItem
+    Friend WithEvents menuItemConfig As System.Windows.Forms.MenuItem
+    Friend WithEvents menuItemStart As System.Windows.Forms.MenuItem
+    Friend WithEvents menuItemExit As System.Windows.Forms.MenuItem
     Friend WithEvents notifyIcon1 As System.Windows.Forms.NotifyIcon
 
     ' Application entry point; instantiates the main form and runs the application
@@ -74,7 +74,7 @@ Public NotInheritable Class Form1
     End Sub
 
     ' Config menu item to configure the application
-    Private Sub menuItem1_Click(ByVal Sender As Object, ByVal e As EventArgs) Handles menuItem1.Click
+    Private Sub menuItemConfig_Click(ByVal Sender As Object, ByVal e As EventArgs) Handles menuItemConfig.Click
         If Me.WindowState = FormWindowState.Minimized Then
             Me.WindowState = FormWindowState.Normal
         End If
@@ -84,7 +84,7 @@ Public NotInheritable Class Form1
     End Sub
 
     ' Start the listener; spawns a new thread
-    Private Sub menuItem2_Click(ByVal Sender As Object, ByVal e As EventArgs) Handles menuItem2.Click
+    Private Sub menuItemStart_Click(ByVal Sender As Object, ByVal e As EventArgs) Handles menuItemStart.Click
         ListenThread = New Thread(AddressOf TCPSrv.Main)
         Dim port As String
         port = PortSpinner.Value.ToString
@@ -93,7 +93,7 @@ Public NotInheritable Class Form1
     End Sub
 
     ' Terminate this application
-    Private Sub menuItem3_Click(ByVal Sender As Object, ByVal e As EventArgs) Handles menuItem3.Click
+    Private Sub menuItemExit_Click(ByVal Sender As Object, ByVal e As EventArgs) Handles menuItemExit.Click
         If Not ListenThread Is Nothing Then
             notifyIcon1.Visible = False
             System.Threading.Thread.Sleep(200)

@@ -61,7 +61,7 @@ Public Class ListenerTests
         Using f As New Form1
             f.Show()
             Application.DoEvents()
-            CType(Member(f, "menuItem1"), MenuItem).PerformClick()
+            CType(Member(f, "menuItemConfig"), MenuItem).PerformClick()
             f.Controls("txtConfig").Text = cfg
             CType(f.Controls("PortSpinner"), NumericUpDown).Value = 4321
             Assert.True(f.Visible)
@@ -86,7 +86,7 @@ Public Class ListenerTests
         Using f As New Form1
             f.Controls("txtConfig").Text = Path.Combine(dir, "remote.cfg")
             CType(f.Controls("PortSpinner"), NumericUpDown).Value = port
-            CType(Member(f, "menuItem2"), MenuItem).PerformClick()
+            CType(Member(f, "menuItemStart"), MenuItem).PerformClick()
             Assert.Equal(New String() {"OK play", "Unknown command: stop"}, Send(port, "play", "stop"))
             Assert.Equal(New String() {"OK play"}, Send(port, "play"))
             f.ListenThread.Abort()
@@ -117,9 +117,9 @@ Public Class ListenerTests
         If childPort IsNot Nothing Then
             Dim f As New Form1
             CType(f.Controls("PortSpinner"), NumericUpDown).Value = CInt(childPort)
-            CType(Member(f, "menuItem2"), MenuItem).PerformClick()
+            CType(Member(f, "menuItemStart"), MenuItem).PerformClick()
             Send(CInt(childPort))
-            CType(Member(f, "menuItem3"), MenuItem).PerformClick()
+            CType(Member(f, "menuItemExit"), MenuItem).PerformClick()
             Return
         End If
         Dim port As Integer = FreePort()
