@@ -142,12 +142,10 @@ Partial Public NotInheritable Class Tidal
         End If
         Try
             Answer = WebClientDownload(wn, TidalLink)
-        Catch
+            Log(LogFileName, True, "* Downloading Tidal Albums of Artist '" & ArtistID, True, True)
+        Finally
             DisposeWebClient(wn)
-            Throw
         End Try
-        Log(LogFileName, True, "* Downloading Tidal Albums of Artist '" & ArtistID, True, True)
-        DisposeWebClient(wn)
         Log(LogFileName, True, "* Answer for Album search of Artist'" & ArtistID, True, True)
         Return Answer
     End Function
@@ -251,12 +249,10 @@ Partial Public NotInheritable Class Tidal
                 Log(LogFileName, True, "* Start reading for Albums info search data for Album '" & st2, True, True)
                 Try
                     str = WebClientDownload(Write, st2)
-                Catch
+                    Log(LogFileName, True, "* Download of Albums info search data for Album ID '" & st2, True, True)
+                Finally
                     DisposeWebClient(Write)
-                    Throw
                 End Try
-                Log(LogFileName, True, "* Download of Albums info search data for Album ID '" & st2, True, True)
-                DisposeWebClient(Write)
                 Log(LogFileName, True, "* Getting Albums info Finished for Album ID '" & AlbumsIDString, True, True)
                 GetAlbums = str
                 Exit Do
@@ -295,12 +291,10 @@ Partial Public NotInheritable Class Tidal
                 Log(LogFileName, True, "* Start downloading for Albums infos search data for Album ID '" & st1, True, True)
                 Try
                     str = WebClientDownload(Write, st1)
-                Catch
+                    Log(LogFileName, True, "* End downloading Albums info for Album ID '" & st1, True, True)
+                Finally
                     DisposeWebClient(Write)
-                    Throw
                 End Try
-                Log(LogFileName, True, "* End downloading Albums info for Album ID '" & st1, True, True)
-                DisposeWebClient(Write)
                 Log(LogFileName, True, "* Finished downloading Album id for '" & AlbumID, True, True)
                 GetTracksForAlbum = str
                 Exit Do
