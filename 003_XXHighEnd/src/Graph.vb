@@ -26,7 +26,7 @@ Public Class Graph
     Public Track02
     Public StartSample As UInt32
     Public EndSample As UInt32
-    Public Ratio As Short
+    Public Ratio As Integer
     Public File1 As Boolean = False
     Public File2 As Boolean = False
     Public File3 As Boolean = False
@@ -107,7 +107,7 @@ Public Class Graph
             EndSample = CUInt(52 + (ms * 100) / 2)
             ' Example: a 0 to 300000 ms view spans 15000001 samples; on a 1000-pixel area Ratio =
             ' 15000 - 1 = 14999. The -1 makes the column count slightly exceed the width.
-            Ratio = CShort(((EndSample - StartSample + 1) / Gantt1.TimeItemArea.Width) - 1)
+            Ratio = CInt(((EndSample - StartSample + 1) / Gantt1.TimeItemArea.Width) - 1)
             ' Ratio is a Mod divisor below, so zero would throw.
             If Ratio = 0 Then Ratio = 1
             If StartSample < 0 Then StartSample = 0

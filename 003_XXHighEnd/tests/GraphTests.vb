@@ -186,10 +186,13 @@ Public Class GraphTests
         Paint("2009-04-28 17:00:01", "2009-04-28 17:00:02")
         Assert.Equal(50052UI, G.StartSample)
         Assert.Equal(100052UI, G.EndSample)
-        Assert.Equal(CShort(50001 / w - 1), G.Ratio)
+        Assert.Equal(CInt(50001 / w - 1), G.Ratio)
         ' 20 ms on about a thousand pixels rounds to Ratio 0, which becomes 1.
         Paint("2009-04-28 12:00:00", "2009-04-28 12:00:00.02")
-        Assert.Equal(1S, G.Ratio)
+        Assert.Equal(1, G.Ratio)
+        ' A quarter of an hour on about a thousand pixels gives a Ratio past 32767.
+        Paint("2009-04-28 12:00:00", "2009-04-28 12:15:00")
+        Assert.Equal(CInt(45000001 / w - 1), G.Ratio)
         ' Across the hour the end still lies the window's span after the start.
         Paint("2009-04-28 12:59:59", "2009-04-28 13:00:01")
         Assert.Equal(G.StartSample + 100000UI, G.EndSample)
