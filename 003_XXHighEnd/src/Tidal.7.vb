@@ -43,10 +43,19 @@ Partial Public NotInheritable Class Tidal
 
         LoopCount = Sentinels.Constants.GetInt(33044)
         ' The loop has no condition of its own. Its only exit is the Return inside the bound
-        ' check, and that check runs only for pages that take the Else branch of the first marker
-        ' test.
+        ' check, which runs at the start of every pass.
         Do
             LoopCount += Sentinels.Constants.GetInt(33048)
+
+            ' The walk stops when TrackNumber falls below LowestID or below the configured floor,
+            ' whichever comes first. The message box is shown once, and then the Sub returns.
+            If TrackNumber < LowestID Or TrackNumber < Sentinels.Constants.GetInt(33308) Then
+
+                Sentinel060.Log(Me, LogFileName, Sentinels.Constants.GetInt(33312) <> 0, Holder357.Concat(StringTable.GetString(416689), NumberText.FromLong(TrackNumber)), Sentinels.Constants.GetInt(33316) <> 0, Sentinels.Constants.GetInt(33320) <> 0)
+                Dim EndResult As MsgBoxResult = SingletonHolder3762.ShowVbMessage(StringTable.GetString(416708), CType(Sentinels.Constants.GetInt(33324), MsgBoxStyle), Nothing)
+                Return
+
+            End If
 
             SingletonHolder432.SetAddress(SingletonHolder2103.GetBrowser(Sentinels.AppContext.ContextFactory.GetClient()), RegistryEntry177.BuildAddress(TrackNumber))
             SingletonHolder2343.Refresh(SingletonHolder2103.GetBrowser(Sentinels.AppContext.ContextFactory.GetClient()))
@@ -116,12 +125,11 @@ Partial Public NotInheritable Class Tidal
                 End If
 
                 ' This test on the parsed AlbumID picks one of two paths: step TrackNumber on, or
-                ' log the AlbumID and leave TrackNumber where it is for the bound check below.
+                ' log the AlbumID and leave TrackNumber where it is for the next pass.
                 If (If(SingletonHolder0883.ToDouble(CObj(If(SingletonHolder396.Parse(AlbumID) = Sentinels.Constants.GetDouble(33248), 1, 0) = Sentinels.Constants.GetInt(33256))) = Sentinels.Constants.GetDouble(33260), 1, 0) = Sentinels.Constants.GetInt(33268)) Then
                     ' When TrackNumber and MeasureSize(AlbumID) differ by more than the configured
                     ' margin in either direction, the pass steps once and restarts with Continue
-                    ' Do. It then skips the bound check below, so only passes that stay within the
-                    ' margin can end the walk.
+                    ' Do.
                     If TrackNumber - SingletonHolder0243.MeasureSize(AlbumID) > Sentinels.Constants.GetDouble(33272) Or SingletonHolder0243.MeasureSize(AlbumID) - TrackNumber > Sentinels.Constants.GetDouble(33280) Then
                         TrackNumber -= Sentinels.Constants.GetInt(33288)
                         Continue Do
@@ -129,17 +137,6 @@ Partial Public NotInheritable Class Tidal
                     TrackNumber -= Sentinels.Constants.GetInt(33292)
                 Else
                     Sentinel060.Log(Me, LogFileName, Sentinels.Constants.GetInt(33296) <> 0, Holder357.Concat(StringTable.GetString(416656), AlbumID), Sentinels.Constants.GetInt(33300) <> 0, Sentinels.Constants.GetInt(33304) <> 0)
-                End If
-
-                ' The walk stops when TrackNumber falls below LowestID or below the configured
-                ' floor, whichever comes first. The message box is shown once, and then the Sub
-                ' returns.
-                If TrackNumber < LowestID Or TrackNumber < Sentinels.Constants.GetInt(33308) Then
-
-                    Sentinel060.Log(Me, LogFileName, Sentinels.Constants.GetInt(33312) <> 0, Holder357.Concat(StringTable.GetString(416689), NumberText.FromLong(TrackNumber)), Sentinels.Constants.GetInt(33316) <> 0, Sentinels.Constants.GetInt(33320) <> 0)
-                    Dim EndResult As MsgBoxResult = SingletonHolder3762.ShowVbMessage(StringTable.GetString(416708), CType(Sentinels.Constants.GetInt(33324), MsgBoxStyle), Nothing)
-                    Return
-
                 End If
 
             End If
@@ -187,8 +184,8 @@ Partial Public NotInheritable Class Tidal
 
     ''' <summary>
     ''' Reads pages from TrackNumber onward, stepping one way or the other depending on whether
-    ''' Direction matches the same string GetMQAAlbums starts with. It returns one configured value
-    ''' as soon as a page lacks the marker, and another once Attempt passes NumOfAttempts.
+    ''' Direction matches the same string GetMQAAlbums starts with. It returns the number of the
+    ''' first page that lacks the marker, or a configured value once Attempt passes NumOfAttempts.
     ''' </summary>
     Function FindExistingTrack(ByVal TrackNumber As Long, ByVal Direction As String, ByVal NumOfAttempts As Integer) As Long
         Dim OriginalTrack As Long
@@ -213,10 +210,7 @@ Partial Public NotInheritable Class Tidal
             TrackNumber = RegistryEntry405.ToLong(SingletonHolder2083.Add(TrackNumber, SingletonHolder417.Choose(Holder135.Compare(Direction, StringTable.GetString(416533), Sentinels.Constants.GetInt(33404) <> 0) = Sentinels.Constants.GetInt(33408), Sentinels.Constants.GetInt(33412), Sentinels.Constants.GetInt(33416))))
         Loop
 
-        ' TrackNumber is passed ByVal, so restoring it here does not change the caller's value.
-        ' The position found is not returned.
-        TrackNumber = OriginalTrack
-        Return Sentinels.Constants.GetInt(33420)
+        Return TrackNumber
 
     End Function
 
@@ -373,6 +367,7 @@ Partial Public NotInheritable Class Tidal
             Sentinel060.Log(Me, LogFileName, Sentinels.Constants.GetInt(33696) <> 0, Holder357.Concat(StringTable.GetString(417758), AlbumID), Sentinels.Constants.GetInt(33700) <> 0, Sentinels.Constants.GetInt(33704) <> 0)
 
             ArtistInfoWriter.WriteRow(Me, FileCounter, HTMLTitle, CountryCode, StringTable.GetString(403861), original, ArtistNameAlbumName, ImageArray, StringTable.GetString(403889), AudioQuality, MQARate)
+            Worked = True
 
             Sentinel060.Log(Me, LogFileName, Sentinels.Constants.GetInt(33708) <> 0, Holder357.Concat(StringTable.GetString(417879), AlbumID), Sentinels.Constants.GetInt(33712) <> 0, Sentinels.Constants.GetInt(33716) <> 0)
 
@@ -411,7 +406,7 @@ Partial Public NotInheritable Class Tidal
         ' produces a file name with no trailing part.
         Position = SingletonHolder0013.LastIndexOf(ImageURL, StringTable.GetString(61871))
         If Position > Sentinels.Constants.GetInt(33736) Then
-            Extension = Holder171.Left(ImageURL, Position)
+            Extension = ImageURL.Substring(Position)
         End If
 
         ImageWidth = Holder219.Replace(ImageWidth, StringTable.GetString(415960), "")
