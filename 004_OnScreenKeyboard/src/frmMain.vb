@@ -1013,14 +1013,13 @@ SizeOK:
             End If
 
             ' Pass character to pre-existing Window
-            TreatSpecial()
-
             SetXXWindow()
             If Not Window = Nothing Then
                 SetForegroundWindow(Window)
-                SendKeys.SendWait(Special & IIf(CapsLock.Checked = True And Special = "^", UCase(Key), Key))
+                SendKeys.SendWait(Special & IIf(CapsLock.Checked = True And Special <> "^", UCase(Key), Key))
                 SetForegroundWindow(Window)
             End If
+            TreatSpecial()
             PrevKey = Key
             KeyActive = False
 
