@@ -188,10 +188,7 @@ Partial Public NotInheritable Class Tidal
     ''' first page that lacks the marker, or a configured value once Attempt passes NumOfAttempts.
     ''' </summary>
     Function FindExistingTrack(ByVal TrackNumber As Long, ByVal Direction As String, ByVal NumOfAttempts As Integer) As Long
-        Dim OriginalTrack As Long
         Dim PageText As String = ""
-
-        OriginalTrack = TrackNumber
 
         Dim Attempt As Integer = Sentinels.Constants.GetInt(33388)
         Do
